@@ -25,7 +25,7 @@ Namespace ACLClient
         ''' setEDINotifyAcknowledgmentCompleted. userState comes back unchanged in the event args
         ''' and is the key CancelAsync uses, so each overlapping call should get its own object.
         ''' </summary>
-        Public Sub setEDINotifyAcknowledgmentAsync(ByVal strApiKey As String, ByVal strApiUser As String, ByVal strApiPassword As String, ByVal strDocumentID As String, ByVal strSubject As String, ByVal strMessage As String, ByVal strAccountID As String, ByVal userState As Object)
+        Public Overloads Sub setEDINotifyAcknowledgmentAsync(ByVal strApiKey As String, ByVal strApiUser As String, ByVal strApiPassword As String, ByVal strDocumentID As String, ByVal strSubject As String, ByVal strMessage As String, ByVal strAccountID As String, ByVal userState As Object)
             ' The callback is built once per client instance and reused by every later call.
             ' InvokeAsync posts it through the synchronization context that was current when the
             ' call started, so a call begun on a UI thread runs its handler on that thread.

@@ -4,7 +4,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace ALBELORClient
+Namespace ACLClient
 Partial Public Class MireVoClientLibrary_v3
     Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
     

@@ -2,7 +2,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace ALBELORClient
+Namespace ACLClient
 
     ''' <summary>
     ''' Every handler here has the same shape: the sender as Object and an argument type named after
@@ -90,7 +90,7 @@ Namespace MIREVOCloud
 
     ''' <summary>
     ''' Handlers in this namespace take this namespace's argument types, never those of
-    ''' VisualBasic.ALBELORClient, even where the call names match.
+    ''' VisualBasic.ACLClient, even where the call names match.
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2556.0")> _
     Public Delegate Sub getDateTimeCompletedEventHandler(ByVal sender As Object, ByVal e As getDateTimeCompletedEventArgs)
@@ -99,7 +99,7 @@ Namespace MIREVOCloud
     Public Delegate Sub setMessageCompletedEventHandler(ByVal sender As Object, ByVal e As setMessageCompletedEventArgs)
 
     ''' <summary>
-    ''' This has the same name as the delegate in VisualBasic.ALBELORClient, but it is a separate
+    ''' This has the same name as the delegate in VisualBasic.ACLClient, but it is a separate
     ''' type whose argument is this namespace's own event argument type. A handler written for one
     ''' service therefore cannot be attached to the other service's upload event. Code that imports
     ''' both namespaces must qualify the name, or the reference is ambiguous.

@@ -7,7 +7,7 @@ Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
 
-Namespace ALBELORClient
+Namespace ACLClient
     
     ''' <summary>
     ''' Handler signature for the completion events of the business-data service. sender is the
@@ -47,7 +47,7 @@ Namespace ALBELORClient
     Public Delegate Sub getLicenseCompletedEventHandler(ByVal sender As Object, ByVal e As getLicenseCompletedEventArgs)
     
     ''' <summary>
-    ''' This delegate belongs to VisualBasic.ALBELORClient. It is a different type from any
+    ''' This delegate belongs to VisualBasic.ACLClient. It is a different type from any
     ''' getDateTimeCompletedEventHandler in VisualBasic.MIREVOCloud, and the namespace decides which
     ''' one code binds to.
     ''' </summary>
