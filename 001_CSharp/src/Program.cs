@@ -62,7 +62,7 @@ namespace CSharp
     {
         public static void Main(string[] args)
         {
-            var client = new RestClient("https://commcenter.example/apis/rest/silver/");
+            var client = new RestClient(args.Length > 0 ? args[0] : "https://commcenter.example/apis/rest/silver/");
             var request = new RestRequest("Message", Method.POST);
             // The date string is "yyyyMMdd HHmmss" text, passed through unchanged. Arguments bind
             // by position, so each value must line up with the constructor order.
