@@ -8,7 +8,29 @@ Public Class ACLClientTests
     Private Const User As String = "user"
     Private Const Pass As String = "pass"
     
-    Private ReadOnly client As New ACLClient.MireVoClientLibrary_v3()
+    Private ReadOnly client As New RecordingClient()
+    
+    ''' <summary>
+    ''' The business-data client, keeping the SOAPAction of each request that it sends.
+    ''' </summary>
+    Private Class RecordingClient
+        Inherits ACLClient.MireVoClientLibrary_v3
+        
+        Public ReadOnly Actions As New System.Collections.Generic.List(Of String)()
+        
+        Protected Overrides Function GetWebResponse(ByVal request As System.Net.WebRequest) As System.Net.WebResponse
+            Me.Actions.Add(request.Headers("SOAPAction").Trim(""""c))
+            Return MyBase.GetWebResponse(request)
+        End Function
+    End Class
+    
+    ''' <summary>
+    ''' Every call so far went out in the namespace of the client's service binding.
+    ''' </summary>
+    Private Sub AssertSentInTheServiceNamespace()
+        Dim binding As System.Web.Services.WebServiceBindingAttribute = CType(System.Attribute.GetCustomAttribute(GetType(ACLClient.MireVoClientLibrary_v3), GetType(System.Web.Services.WebServiceBindingAttribute)), System.Web.Services.WebServiceBindingAttribute)
+        Assert.All(Me.client.Actions, Sub(action) Assert.StartsWith(binding.Namespace, action))
+    End Sub
     
     <Fact>
     Public Sub ContactsAreSavedAndRead()
@@ -43,6 +65,7 @@ Public Class ACLClientTests
         Assert.Equal("pass", Me.client.getCNXbyPK(Key, User, Pass).Tables("getCNXbyPK").Rows(0)("strApiPassword"))
         Assert.Equal("getCNXPKbyName(strBase=base1, strApiUser=user, strApiPassword=pass)", Me.client.getCNXPKbyName("base1", User, Pass))
         Assert.Equal(System.DateTime.Now.ToString("yyyy-MM-dd"), Me.client.getDateTime("yyyy-MM-dd"))
+        Me.AssertSentInTheServiceNamespace()
     End Sub
     
     <Fact>
@@ -97,6 +120,7 @@ Public Class ACLClientTests
         Assert.Contains("strPKPers=C1, intAction=1", Me.client.setTaskContactRelated(Key, User, Pass, "T1", "C1", 1))
         Assert.Contains("strPKTask=T1)", Me.client.setTaskNotify(Key, User, Pass, "T1"))
         Assert.Contains("strFieldPK=F1, strValue=high", Me.client.setTaskCustomFieldValue(Key, User, Pass, "T1", "F1", "high"))
+        Me.AssertSentInTheServiceNamespace()
     End Sub
     
     <Fact>
@@ -118,6 +142,7 @@ Public Class ACLClientTests
         Assert.Contains("strDocumentID=D1, blnSandbox=false", Me.client.getEDIXMLfromGP(Key, User, Pass, "D1", False))
         Assert.StartsWith("setEDINotifyDocument(", Me.client.setEDINotifyDocument(Key, User, Pass, "D1", "Invoice", "Attached", "ACC"))
         Assert.Contains("strSubject=Received, strMessage=Thanks, strAccountID=ACC", Me.client.setEDINotifyAcknowledgment(Key, User, Pass, "D1", "Received", "Thanks", "ACC"))
+        Me.AssertSentInTheServiceNamespace()
     End Sub
     
     <Fact>

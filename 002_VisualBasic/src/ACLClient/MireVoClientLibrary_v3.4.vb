@@ -45,7 +45,7 @@ Namespace ACLClient
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://taskservice.example/getDocData", RequestNamespace:="http://taskservice.example/", ResponseNamespace:="http://taskservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://melsara.com/getDocData", RequestNamespace:="http://melsara.com/", ResponseNamespace:="http://melsara.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function getDocData(ByVal strApiKey As String, ByVal strApiUser As String, ByVal strApiPassword As String, ByVal intType As Integer, ByRef strResult As String, ByVal strPKReg As String, ByVal strPKVersion As String, ByVal intTop As Integer, ByVal strWhere As String, ByVal strOrderBy As String, ByVal strGroupBy As String, ByVal strWhereAdc As String, ByVal intPageSize As Integer, ByVal intPageNumber As Integer) As Boolean
             ' The base class finds the operation by this name and serializes the array by position
             ' against this method's parameter list, so the array must keep the signature's order
@@ -92,7 +92,7 @@ Namespace ACLClient
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://taskservice.example/setTask", RequestNamespace:="http://taskservice.example/", ResponseNamespace:="http://taskservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://melsara.com/setTask", RequestNamespace:="http://melsara.com/", ResponseNamespace:="http://melsara.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function setTask(ByVal strApiKey As String, ByVal strApiUser As String, ByVal strApiPassword As String, ByVal strPKTask As String, ByVal strPKType As String, ByVal strPKPers As String, ByVal strSubject As String, ByVal strDescrip As String, ByVal strStatus As String, ByVal intPriority As Integer, ByVal strPKUsrFrom As String, ByVal strPKUsrTo As String, ByVal strPKProcess As String, ByVal strDateIni As String, ByVal strDateDue As String, ByVal strPKExpedient As String, ByVal strPKRef As String) As String
             ' Every operation sends the API key, user and password as the first three body
             ' elements of each request, so they must stay in the first three positions of every
@@ -122,7 +122,7 @@ Namespace ACLClient
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://taskservice.example/getTask", RequestNamespace:="http://taskservice.example/", ResponseNamespace:="http://taskservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://melsara.com/getTask", RequestNamespace:="http://melsara.com/", ResponseNamespace:="http://melsara.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function getTask(ByVal strApiKey As String, ByVal strApiUser As String, ByVal strApiPassword As String, ByRef dsDataResult As System.Data.DataSet, ByVal intTop As Integer, ByVal strWhereDraft As String, ByVal strWhereProc As String, ByVal strOrderBy As String) As String
             Dim results() As Object = Me.Invoke("getTask", New Object() {strApiKey, strApiUser, strApiPassword, dsDataResult, intTop, strWhereDraft, strWhereProc, strOrderBy})
             ' dsDataResult is sent as input and then the caller's variable is reassigned from
@@ -155,7 +155,7 @@ Namespace ACLClient
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://taskservice.example/getTaskCustomFieldValue", RequestNamespace:="http://taskservice.example/", ResponseNamespace:="http://taskservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://melsara.com/getTaskCustomFieldValue", RequestNamespace:="http://melsara.com/", ResponseNamespace:="http://melsara.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function getTaskCustomFieldValue(ByVal strApiKey As String, ByVal strApiUser As String, ByVal strApiPassword As String, ByRef dsDataResult As System.Data.DataSet, ByVal strPKTask As String, ByVal strPKCustomField As String) As String
             Dim results() As Object = Me.Invoke("getTaskCustomFieldValue", New Object() {strApiKey, strApiUser, strApiPassword, dsDataResult, strPKTask, strPKCustomField})
             ' Same index rule as getTask: the return string sits at 0 and the single ByRef DataSet
@@ -187,7 +187,7 @@ Namespace ACLClient
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://taskservice.example/getTaskCustomFieldValueXML", RequestNamespace:="http://taskservice.example/", ResponseNamespace:="http://taskservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://melsara.com/getTaskCustomFieldValueXML", RequestNamespace:="http://melsara.com/", ResponseNamespace:="http://melsara.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function getTaskCustomFieldValueXML(ByVal strApiKey As String, ByVal strApiUser As String, ByVal strApiPassword As String, ByVal strPKTask As String, ByVal strPKCustomField As String) As String
             ' This XML variant has no ByRef parameter, so the response holds only the return value
             ' at index 0.
@@ -216,7 +216,7 @@ Namespace ACLClient
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://taskservice.example/setTaskContactRelated", RequestNamespace:="http://taskservice.example/", ResponseNamespace:="http://taskservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://melsara.com/setTaskContactRelated", RequestNamespace:="http://melsara.com/", ResponseNamespace:="http://melsara.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function setTaskContactRelated(ByVal strApiKey As String, ByVal strApiUser As String, ByVal strApiPassword As String, ByVal strPKTask As String, ByVal strPKPers As String, ByVal intAction As Integer) As String
             ' intAction travels as an integer element, and nothing here checks its range before
             ' sending.
@@ -245,7 +245,7 @@ Namespace ACLClient
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://taskservice.example/setTaskNotify", RequestNamespace:="http://taskservice.example/", ResponseNamespace:="http://taskservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://melsara.com/setTaskNotify", RequestNamespace:="http://melsara.com/", ResponseNamespace:="http://melsara.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function setTaskNotify(ByVal strApiKey As String, ByVal strApiUser As String, ByVal strApiPassword As String, ByVal strPKTask As String) As String
             Dim results() As Object = Me.Invoke("setTaskNotify", New Object() {strApiKey, strApiUser, strApiPassword, strPKTask})
             Return CType(results(0),String)
@@ -272,7 +272,7 @@ Namespace ACLClient
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://taskservice.example/setTaskCustomFieldValue", RequestNamespace:="http://taskservice.example/", ResponseNamespace:="http://taskservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://melsara.com/setTaskCustomFieldValue", RequestNamespace:="http://melsara.com/", ResponseNamespace:="http://melsara.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function setTaskCustomFieldValue(ByVal strApiKey As String, ByVal strApiUser As String, ByVal strApiPassword As String, ByVal strPKTask As String, ByVal strFieldPK As String, ByVal strValue As String) As String
             ' strValue is sent as a string whatever the field's kind. Nothing here converts or
             ' validates it, so the caller must format it.
@@ -301,7 +301,7 @@ Namespace ACLClient
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://taskservice.example/setEDIDocCompactProcess_AS", RequestNamespace:="http://taskservice.example/", ResponseNamespace:="http://taskservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://melsara.com/setEDIDocCompactProcess_AS", RequestNamespace:="http://melsara.com/", ResponseNamespace:="http://melsara.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function setEDIDocCompactProcess_AS(ByVal strApiKey As String, ByVal strApiUser As String, ByVal strApiPassword As String, ByVal strConsecutiveID As String, ByVal intSituation As Integer, ByVal strReceiverID As String, ByVal strReceiverAddressID As String, ByVal strPaymentMethods As String, ByVal strCode As String, ByVal strDetail As String, ByVal decAmount As Decimal, ByVal strComent As String, ByVal intPDFDecimals As Integer, ByVal strAditional As String, ByVal strInfoRefTypeDoc As String, ByVal strInfoRefNo As String, ByVal strInfoRefDatetime As String, ByVal strInfoRefID As String, ByVal strInfoRefReason As String, ByVal blnSandbox As Boolean) As String
             ' The array holds twenty values. decAmount is serialized as an xsd:decimal and
             ' blnSandbox as an xsd:boolean. Nothing here checks the amount, its precision, or
@@ -333,7 +333,7 @@ Namespace ACLClient
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://taskservice.example/setEDIDocHeader", RequestNamespace:="http://taskservice.example/", ResponseNamespace:="http://taskservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://melsara.com/setEDIDocHeader", RequestNamespace:="http://melsara.com/", ResponseNamespace:="http://melsara.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function setEDIDocHeader(ByVal strApiKey As String, ByVal strApiUser As String, ByVal strApiPassword As String, ByVal intAction As Integer, ByVal strDocumentID As String, ByVal strConsecutiveID As String, ByVal intSituation As Integer, ByVal strReceiverID As String, ByVal strReceiverAddressID As String, ByVal strDatetime As String, ByVal strCurrencyID As String, ByVal strSaleConditionID As String, ByVal strCreditTerm As String, ByVal strPaymentMethods As String, ByVal decTotalNoTaxed As Decimal, ByVal decTotalTaxed As Decimal, ByVal decTotalServTaxed As Decimal, ByVal decTotalServNoTaxed As Decimal, ByVal decTotalProdsTaxed As Decimal, ByVal decTotalProdsNoTaxed As Decimal, ByVal decTotalDiscounts As Decimal, ByVal decTotalTax As Decimal, ByVal decTotalSale As Decimal, ByVal decTotalSaleNet As Decimal, ByVal decTotalDoc As Decimal, ByVal strInfoRefTypeDoc As String, ByVal strInfoRefNo As String, ByVal strInfoRefDatetime As String, ByVal strInfoRefID As String, ByVal strInfoRefReason As String, ByVal strComent As String, ByVal strSaler As String, ByVal strBuyOrder As String, ByVal strSaleOrder As String, ByVal intPDFDecimals As Integer, ByVal strAditional As String) As String
             ' The array holds thirty-six values in signature order, with eleven adjacent Decimal
             ' totals in positions 15 through 25. Swapping two of them still compiles and sends
