@@ -60,7 +60,15 @@ namespace Backend
                 }
                 catch (Exception e)
                 {
-                    Reply(context.Response, 500, "text/plain", e.Message);
+                    try
+                    {
+                        Reply(context.Response, 500, "text/plain", e.Message);
+                    }
+                    catch (Exception)
+                    {
+                        // The caller has gone: drop its connection and serve the next request.
+                        context.Response.Abort();
+                    }
                 }
             }
         }
